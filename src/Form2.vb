@@ -1,6 +1,8 @@
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
+    Dim prXM(20, 20) As String
+
 #Region "БаллЗаСЧЕКLISTBOX2"
 
 
