@@ -91,7 +91,7 @@ Public Class Form1
         Shell(chasen, AppWinStyle.MinimizedFocus, True)
         '' データを読みこみアレイに格納 
 
-        FileOpen(1, mypath + "\data\rdata.txt ", OpenMode.Input, OpenAccess.Default, OpenShare.Default)
+        FileOpen(1, mypath + "\data\rdata.txt", OpenMode.Input, OpenAccess.Default, OpenShare.Default)
         Do Until EOF(1)
             prB = prB + 1
             Input(1, prDK(prB))
