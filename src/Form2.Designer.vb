@@ -320,7 +320,7 @@ Partial Class Form2
         'Button8
         '
         Me.Button8.Font = New System.Drawing.Font("MS UI Gothic", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Button8.Location = New System.Drawing.Point(347, 55)
+        Me.Button8.Location = New System.Drawing.Point(305, 55)
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(40, 40)
         Me.Button8.TabIndex = 8
@@ -330,7 +330,7 @@ Partial Class Form2
         'Button9
         '
         Me.Button9.Font = New System.Drawing.Font("MS UI Gothic", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Button9.Location = New System.Drawing.Point(305, 55)
+        Me.Button9.Location = New System.Drawing.Point(347, 55)
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(40, 40)
         Me.Button9.TabIndex = 9
@@ -729,7 +729,7 @@ Partial Class Form2
         'Button48
         '
         Me.Button48.Font = New System.Drawing.Font("MS UI Gothic", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Button48.Location = New System.Drawing.Point(137, 181)
+        Me.Button48.Location = New System.Drawing.Point(95, 181)
         Me.Button48.Name = "Button48"
         Me.Button48.Size = New System.Drawing.Size(40, 40)
         Me.Button48.TabIndex = 49
@@ -739,7 +739,7 @@ Partial Class Form2
         'Button49
         '
         Me.Button49.Font = New System.Drawing.Font("MS UI Gothic", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Button49.Location = New System.Drawing.Point(95, 181)
+        Me.Button49.Location = New System.Drawing.Point(137, 181)
         Me.Button49.Name = "Button49"
         Me.Button49.Size = New System.Drawing.Size(40, 40)
         Me.Button49.TabIndex = 50

@@ -1,7 +1,29 @@
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
+    Dim prXN(20, 20) As String
     Dim prXM(20, 20) As String
+
+    Private Sub Form2_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
+        ' The map is read from the data folder in the order Form1 saved it, C outer and D inner.
+        Dim mypath As String = System.IO.Directory.GetCurrentDirectory
+        FileOpen(1, mypath + "\data\xnamae.txt", OpenMode.Input, OpenAccess.Default, OpenShare.Default)
+        For C = 1 To 15
+            For D = 1 To 15
+                prXN(C, D) = LineInput(1)
+                Controls("Button" & ((C - 1) * 15 + D)).Text = prXN(C, D)
+            Next
+        Next
+        FileClose(1)
+
+        FileOpen(1, mypath + "\data\xbun.txt", OpenMode.Input, OpenAccess.Default, OpenShare.Default)
+        For C = 1 To 15
+            For D = 1 To 15
+                prXM(C, D) = LineInput(1)
+            Next
+        Next
+        FileClose(1)
+    End Sub
 
 #Region "БаллЗаСЧЕКLISTBOX2"
 
@@ -13,81 +35,76 @@ Partial Public Class Form2
     ''' at 1 and the column never goes above 15. When a button is renumbered or added, its handler
     ''' must keep to this formula, or it will show another entry.
     ''' </summary>
-    Protected Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' This replaces the whole box text rather than appending to it, so only the last pressed
         ' entry stays visible.
         TextBox1.Text = prXM(1, 1)
     End Sub
-    ''' <summary>
-    ''' This method has no Handles clause, and the same goes for Button1 to Button52. Such a method
-    ''' runs on a click only if it is attached with AddHandler. If both a Handles clause and
-    ''' AddHandler point at it, it runs twice per click.
-    ''' </summary>
-    Protected Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         TextBox1.Text = prXM(1, 2)
 
     End Sub
-    Protected Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         TextBox1.Text = prXM(1, 3)
 
     End Sub
 
-    Protected Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         TextBox1.Text = prXM(1, 4)
 
     End Sub
 
-    Protected Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         TextBox1.Text = prXM(1, 5)
 
     End Sub
 
-    Protected Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         TextBox1.Text = prXM(1, 6)
 
     End Sub
 
-    Protected Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         TextBox1.Text = prXM(1, 7)
 
     End Sub
 
-    Protected Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         TextBox1.Text = prXM(1, 8)
 
     End Sub
 
-    Protected Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         TextBox1.Text = prXM(1, 9)
 
     End Sub
 
-    Protected Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         TextBox1.Text = prXM(1, 10)
 
     End Sub
 
-    Protected Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         TextBox1.Text = prXM(1, 11)
 
     End Sub
 
-    Protected Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         TextBox1.Text = prXM(1, 12)
 
     End Sub
 
-    Protected Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         TextBox1.Text = prXM(1, 13)
 
     End Sub
 
-    Protected Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         TextBox1.Text = prXM(1, 14)
 
     End Sub
 
-    Protected Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         TextBox1.Text = prXM(1, 15)
 
 
@@ -97,77 +114,77 @@ Partial Public Class Form2
     ''' Row 2 starts here. With n = 16, (16 - 1) \ 15 + 1 = 2 and (16 - 1) Mod 15 + 1 = 1. Each row
     ''' takes fifteen consecutive button numbers.
     ''' </summary>
-    Protected Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         TextBox1.Text = prXM(2, 1)
 
     End Sub
 
-    Protected Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         TextBox1.Text = prXM(2, 2)
 
     End Sub
 
-    Protected Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         TextBox1.Text = prXM(2, 3)
 
     End Sub
 
-    Protected Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
         TextBox1.Text = prXM(2, 4)
 
     End Sub
 
-    Protected Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
         TextBox1.Text = prXM(2, 5)
 
     End Sub
 
-    Protected Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
         TextBox1.Text = prXM(2, 6)
 
     End Sub
 
-    Protected Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
         TextBox1.Text = prXM(2, 7)
 
     End Sub
 
-    Protected Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
         TextBox1.Text = prXM(2, 8)
 
     End Sub
 
-    Protected Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
         TextBox1.Text = prXM(2, 9)
 
     End Sub
 
-    Protected Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
         TextBox1.Text = prXM(2, 10)
 
     End Sub
 
-    Protected Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
         TextBox1.Text = prXM(2, 11)
 
     End Sub
 
-    Protected Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
         TextBox1.Text = prXM(2, 12)
 
     End Sub
 
-    Protected Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
         TextBox1.Text = prXM(2, 13)
 
     End Sub
 
-    Protected Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
         TextBox1.Text = prXM(2, 14)
 
     End Sub
 
-    Protected Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click
         ' Button30 closes row 2. Here (30 - 1) \ 15 + 1 = 2 and (30 - 1) Mod 15 + 1 = 15, so 15 is
         ' the highest column any button reads.
         TextBox1.Text = prXM(2, 15)
@@ -178,121 +195,121 @@ Partial Public Class Form2
     ''' <summary>
     ''' Row 3 covers Button31 to Button45.
     ''' </summary>
-    Protected Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
         TextBox1.Text = prXM(3, 1)
 
     End Sub
 
-    Protected Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button32.Click
         TextBox1.Text = prXM(3, 2)
 
     End Sub
 
-    Protected Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
         TextBox1.Text = prXM(3, 3)
 
     End Sub
 
-    Protected Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button34.Click
         TextBox1.Text = prXM(3, 4)
 
     End Sub
 
-    Protected Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button35.Click
         TextBox1.Text = prXM(3, 5)
 
     End Sub
 
-    Protected Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button36.Click
         TextBox1.Text = prXM(3, 6)
 
     End Sub
 
-    Protected Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button37.Click
         TextBox1.Text = prXM(3, 7)
 
     End Sub
 
-    Protected Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button38.Click
         TextBox1.Text = prXM(3, 8)
 
     End Sub
 
-    Protected Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button39.Click
         TextBox1.Text = prXM(3, 9)
 
     End Sub
 
-    Protected Sub Button40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button40.Click
         TextBox1.Text = prXM(3, 10)
 
     End Sub
 
-    Protected Sub Button41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button41.Click
         TextBox1.Text = prXM(3, 11)
 
     End Sub
 
-    Protected Sub Button42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button42.Click
         TextBox1.Text = prXM(3, 12)
 
     End Sub
 
-    Protected Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button43.Click
         TextBox1.Text = prXM(3, 13)
 
     End Sub
 
-    Protected Sub Button44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button44.Click
         TextBox1.Text = prXM(3, 14)
 
     End Sub
 
-    Protected Sub Button45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button45.Click
         TextBox1.Text = prXM(3, 15)
 
     End Sub
 
     ''' <summary>
-    ''' Row 4 covers Button46 to Button60. Button46 to Button52 still carry no Handles clause.
+    ''' Row 4 covers Button46 to Button60.
     ''' </summary>
-    Protected Sub Button46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button46.Click
         TextBox1.Text = prXM(4, 1)
 
     End Sub
 
-    Protected Sub Button47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button47.Click
         TextBox1.Text = prXM(4, 2)
 
     End Sub
 
-    Protected Sub Button48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button48.Click
         TextBox1.Text = prXM(4, 3)
 
     End Sub
 
-    Protected Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button49.Click
         TextBox1.Text = prXM(4, 4)
 
     End Sub
 
-    Protected Sub Button50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button50.Click
         TextBox1.Text = prXM(4, 5)
 
     End Sub
 
-    Protected Sub Button51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button51.Click
         TextBox1.Text = prXM(4, 6)
 
     End Sub
 
-    Protected Sub Button52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Sub Button52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button52.Click
         TextBox1.Text = prXM(4, 7)
 
     End Sub
 
     ''' <summary>
-    ''' From Button53 onward each handler binds itself through Handles, which needs the button to be
+    ''' Each handler binds itself through Handles, which needs the button to be
     ''' declared WithEvents in this class. For n = 53, (53 - 1) \ 15 + 1 = 4 and (53 - 1) Mod 15 + 1
     ''' = 8. If the clause is removed, the click no longer reaches this method.
     ''' </summary>
@@ -1074,8 +1091,7 @@ Partial Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' Row 14 starts at Button196. Only four of its columns have a handler here, Button196 to
-    ''' Button199, which read (14, 1) to (14, 4).
+    ''' Row 14 covers Button196 to Button210.
     ''' </summary>
     Protected Sub Button196_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button196.Click
         TextBox1.Text = prXM(14, 1)
@@ -1095,12 +1111,167 @@ Partial Public Class Form2
 
     End Sub
 
-    ''' <summary>
-    ''' Button199 is the last handler in this region: (199 - 1) \ 15 + 1 = 14 and (199 - 1) Mod 15 +
-    ''' 1 = 4. Any new button that continues the grid would be Button200 and would read (14, 5).
-    ''' </summary>
     Protected Sub Button199_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button199.Click
         TextBox1.Text = prXM(14, 4)
+
+
+    End Sub
+
+    Protected Sub Button200_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button200.Click
+        TextBox1.Text = prXM(14, 5)
+
+
+    End Sub
+
+    Protected Sub Button201_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button201.Click
+        TextBox1.Text = prXM(14, 6)
+
+
+    End Sub
+
+    Protected Sub Button202_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button202.Click
+        TextBox1.Text = prXM(14, 7)
+
+
+    End Sub
+
+    Protected Sub Button203_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button203.Click
+        TextBox1.Text = prXM(14, 8)
+
+
+    End Sub
+
+    Protected Sub Button204_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button204.Click
+        TextBox1.Text = prXM(14, 9)
+
+
+    End Sub
+
+    Protected Sub Button205_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button205.Click
+        TextBox1.Text = prXM(14, 10)
+
+
+    End Sub
+
+    Protected Sub Button206_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button206.Click
+        TextBox1.Text = prXM(14, 11)
+
+
+    End Sub
+
+    Protected Sub Button207_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button207.Click
+        TextBox1.Text = prXM(14, 12)
+
+
+    End Sub
+
+    Protected Sub Button208_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button208.Click
+        TextBox1.Text = prXM(14, 13)
+
+
+    End Sub
+
+    Protected Sub Button209_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button209.Click
+        TextBox1.Text = prXM(14, 14)
+
+
+    End Sub
+
+    Protected Sub Button210_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button210.Click
+        TextBox1.Text = prXM(14, 15)
+
+
+    End Sub
+
+    ''' <summary>
+    ''' Row 15 covers Button211 to Button225.
+    ''' </summary>
+    Protected Sub Button211_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button211.Click
+        TextBox1.Text = prXM(15, 1)
+
+
+    End Sub
+
+    Protected Sub Button212_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button212.Click
+        TextBox1.Text = prXM(15, 2)
+
+
+    End Sub
+
+    Protected Sub Button213_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button213.Click
+        TextBox1.Text = prXM(15, 3)
+
+
+    End Sub
+
+    Protected Sub Button214_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button214.Click
+        TextBox1.Text = prXM(15, 4)
+
+
+    End Sub
+
+    Protected Sub Button215_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button215.Click
+        TextBox1.Text = prXM(15, 5)
+
+
+    End Sub
+
+    Protected Sub Button216_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button216.Click
+        TextBox1.Text = prXM(15, 6)
+
+
+    End Sub
+
+    Protected Sub Button217_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button217.Click
+        TextBox1.Text = prXM(15, 7)
+
+
+    End Sub
+
+    Protected Sub Button218_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button218.Click
+        TextBox1.Text = prXM(15, 8)
+
+
+    End Sub
+
+    Protected Sub Button219_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button219.Click
+        TextBox1.Text = prXM(15, 9)
+
+
+    End Sub
+
+    Protected Sub Button220_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button220.Click
+        TextBox1.Text = prXM(15, 10)
+
+
+    End Sub
+
+    Protected Sub Button221_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button221.Click
+        TextBox1.Text = prXM(15, 11)
+
+
+    End Sub
+
+    Protected Sub Button222_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button222.Click
+        TextBox1.Text = prXM(15, 12)
+
+
+    End Sub
+
+    Protected Sub Button223_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button223.Click
+        TextBox1.Text = prXM(15, 13)
+
+
+    End Sub
+
+    Protected Sub Button224_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button224.Click
+        TextBox1.Text = prXM(15, 14)
+
+
+    End Sub
+
+    Protected Sub Button225_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button225.Click
+        TextBox1.Text = prXM(15, 15)
 
 
     End Sub
@@ -1111,9 +1282,7 @@ Partial Public Class Form2
 
     ''' <summary>
     ''' These fields are declared WithEvents, so a Handles ButtonNNN.Click clause in this class can
-    ''' bind to them. The numbers 212 to 225 are not part of the 1 to 199 sequence above. Put
-    ''' through the same formula, they would fall at row 15, columns 2 to 15, but no handler in this
-    ''' file reads prXM for them.
+    ''' bind to them. By the same formula, Button212 to Button225 are row 15, columns 2 to 15.
     ''' </summary>
     Friend WithEvents Button212 As System.Windows.Forms.Button
     Friend WithEvents Button213 As System.Windows.Forms.Button
