@@ -46,6 +46,15 @@ Public Class Form1
         If m = MsgBoxResult.No Then
             Exit Sub
         End If
+        '' 前回のマップ作成の集計を初期値に戻す
+        prA = 0
+        prB = 0
+        prK = 0
+        prN = 0
+        prC = 0
+        prL = 1
+        prM = 1
+        ReDim prEE(50, 2000), prXN(20, 20), prXM(20, 20)
         Label1.Visible = False       'マップ作成終了の文字を隠す
 
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor

@@ -83,6 +83,17 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub MapMadeTwiceInOneSessionHoldsEveryEntryOnce()
+        Dim data = {"山田" & vbTab & "太郎" & vbTab & "今日は良い天気です。", "鈴木" & vbTab & "花子" & vbTab & "私は学生です。"}
+        MakeMap(DialogResult.Yes, data)
+        MakeMap(DialogResult.Yes, data)
+        Dim map = File.ReadAllText(DataFile("xbun.txt"))
+        For Each entry In {"山田太郎:今日は良い天気です。", "鈴木花子:私は学生です。"}
+            Assert.Equal(2, Split(map, entry).Length)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub MapAnsweredNoWritesNothing()
         MakeMap(DialogResult.No, "山田" & vbTab & "太郎" & vbTab & "今日は良い天気です。")
         Assert.False(File.Exists(DataFile("condata.txt")))
