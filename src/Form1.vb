@@ -15,16 +15,16 @@ Public Class Form1
     Dim prSS(100) As String
     Dim prDD As Integer
     Dim prFA, prG As Single
-    Dim prCo(50),
-              prSei(50),
-              prNa(50),
-              prMix(50) As String
+    Dim prCo(100),
+              prSei(100),
+              prNa(100),
+              prMix(100) As String
     Dim chasen As String
     Dim prDK(4000),
             prD(4000, 2),
             Spt() As String,
             prS(4000, 2) As String
-    Dim prEE(50, 2000) As Single
+    Dim prEE(100, 2000) As Single
     Dim prE(4000, 2) As String
     Dim prW(20, 20, 2000) As Single
     Dim prH(20, 20) As Single
@@ -54,7 +54,7 @@ Public Class Form1
         prC = 0
         prL = 1
         prM = 1
-        ReDim prEE(50, 2000), prXN(20, 20), prXM(20, 20)
+        ReDim prEE(100, 2000), prXN(20, 20), prXM(20, 20)
         Label1.Visible = False       'マップ作成終了の文字を隠す
 
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
@@ -174,7 +174,7 @@ NextWord:
             ' stop growing after about three hits.
             For j = 1 To prL
                 ''2つの単語の一致で0.3を加点，0.9を超えない
-                If prS(j, 1) = prE(i, 1) And prS(j, 2) = prE(i, 2) And prEE(prM, j) < 0.9 Then prEE(prM, j) = prEE(prM, j) + 0.3
+                If prS(j, 1) = prE(i, 1) AndAlso prS(j, 2) = prE(i, 2) AndAlso prEE(prM, j) < 0.9 Then prEE(prM, j) = prEE(prM, j) + 0.3
             Next
         Next
 
@@ -223,8 +223,8 @@ NextWord:
                 Next
             Next
             '' @重みベクトルを更新　←ここでW,(C,D)(N)のｋ近傍が更新されている
-            prDD = 7 * (1 - prN / 20000)
-            prFA = 0.4 * (1 - prN / 20000)
+            prDD = 7 * (1 - prN / Math.Max(20000, prA * 500))
+            prFA = 0.4 * (1 - prN / Math.Max(20000, prA * 500))
             ' The four quadrant loops start one index at 1 so the row and column through the best
             ' cell are not updated twice. Every cell in the square gets the same rate.
             For i = 0 To prDD

@@ -93,6 +93,17 @@ Public Class JobTests
         Next
     End Sub
 
+    ' The data set takes up to 100 lines; the map holds them all, its training rate never below zero.
+    <Fact>
+    Public Sub MapOfAHundredEntriesHoldsEveryEntryOnce()
+        MakeMap(DialogResult.Yes, Enumerable.Range(1, 100).Select(Function(i) "名" & i & vbTab & "太郎" & vbTab & If(i Mod 2 = 0, "猫が庭で眠る。", "今日は良い天気です。")).ToArray())
+        Dim map = File.ReadAllText(DataFile("xbun.txt"))
+        For i = 1 To 100
+            Assert.Equal(2, Split(map, "名" & i & "太郎:").Length)
+        Next
+        Assert.True(CSng(GetType(WindowsApplication200.Form1).GetField("prFA", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(form1)) >= 0)
+    End Sub
+
     <Fact>
     Public Sub MapAnsweredNoWritesNothing()
         MakeMap(DialogResult.No, "山田" & vbTab & "太郎" & vbTab & "今日は良い天気です。")
