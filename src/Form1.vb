@@ -61,14 +61,17 @@ Public Class Form1
 
         'data1.txtを読んで，prCo(i),prSei(i),prNa(i)に代入
         FileOpen(1, mypath + "\data\data1.txt", OpenMode.Input, OpenAccess.Default, OpenShare.Default)
-        Do Until EOF(1)
-            prA = prA + 1
-            ' The fields are read in file order: author surname, name, then sentence text.
-            Input(1, prSei(prA))
-            Input(1, prNa(prA))
-            Input(1, prCo(prA))
-        Loop
-        FileClose(1)
+        Try
+            Do Until EOF(1)
+                prA = prA + 1
+                ' The fields are read in file order: author surname, name, then sentence text.
+                Input(1, prSei(prA))
+                Input(1, prNa(prA))
+                Input(1, prCo(prA))
+            Loop
+        Finally
+            FileClose(1)
+        End Try
         '' chasen用にcondata.txtを作成，チャセンを実行してrDATA.txtにチェックさせる。
         FileOpen(1, mypath + "\data\condata.txt", OpenMode.Output, OpenAccess.Default, OpenShare.Default)
         For i = 1 To prA
@@ -363,14 +366,17 @@ NextWord:
         FileOpen(1, mypath + "\data\data.txt", OpenMode.Input, OpenAccess.Default, OpenShare.Default)
         prAA = 0
 
-        Do Until EOF(1)
-            prAA = prAA + 1
-            prSS(prAA) = LineInput(1)
-            ' Commas become full-width first, so the commas made from tabs are the only field
-            ' separators that Input reads later.
-            prSS(prAA) = prSS(prAA).Replace(",", "，").Replace(Chr(9), ",").Replace(" ", "").Replace(Chr(34), "").Replace(Chr(33088), "")
-        Loop
-        FileClose(1)
+        Try
+            Do Until EOF(1)
+                prAA = prAA + 1
+                prSS(prAA) = LineInput(1)
+                ' Commas become full-width first, so the commas made from tabs are the only field
+                ' separators that Input reads later.
+                prSS(prAA) = prSS(prAA).Replace(",", "，").Replace(Chr(9), ",").Replace(" ", "").Replace(Chr(34), "").Replace(Chr(33088), "")
+            Loop
+        Finally
+            FileClose(1)
+        End Try
 
         FileOpen(1, mypath + "\data\data1.txt", OpenMode.Output, OpenAccess.Default, OpenShare.Default)
         For i = 1 To prAA
