@@ -1,7 +1,6 @@
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
-    Dim prXN(20, 20) As String
     Dim prXM(20, 20) As String
 
     Private Sub Form2_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
@@ -10,8 +9,7 @@ Partial Public Class Form2
         FileOpen(1, mypath + "\data\xnamae.txt", OpenMode.Input, OpenAccess.Default, OpenShare.Default)
         For C = 1 To 15
             For D = 1 To 15
-                prXN(C, D) = LineInput(1)
-                Controls("Button" & ((C - 1) * 15 + D)).Text = prXN(C, D)
+                Controls("Button" & ((C - 1) * 15 + D)).Text = LineInput(1)
             Next
         Next
         FileClose(1)
