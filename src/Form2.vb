@@ -23,7 +23,7 @@ Partial Public Class Form2
         FileClose(1)
     End Sub
 
-#Region "БаллЗаСЧЕКLISTBOX2"
+#Region "Map cell buttons"
 
 
     ''' <summary>
