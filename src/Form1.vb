@@ -97,7 +97,7 @@ Public Class Form1
         FileClose(1)
 
         ''  rDATA.txtには１行目に作成されたデータを入れている。（１行目は空行）
-        chasen = Chr(34) + mypath + "\chasen\chasen.exe" + Chr(34) + " -o " + Chr(34) + mypath + "\data\rdata.txt" + Chr(34) + " " + Chr(34) + mypath + "\data\condata.txt" + Chr(34)
+        chasen = ControlChars.Quote + mypath + "\chasen\chasen.exe" + ControlChars.Quote + " -o " + ControlChars.Quote + mypath + "\data\rdata.txt" + ControlChars.Quote + " " + ControlChars.Quote + mypath + "\data\condata.txt" + ControlChars.Quote
         ' Wait is True, so rdata.txt is complete before it is read. Quoting each path lets mypath
         ' contain spaces.
         Shell(chasen, AppWinStyle.MinimizedFocus, True)
@@ -372,7 +372,7 @@ NextWord:
                 prSS(prAA) = LineInput(1)
                 ' Commas become full-width first, so the commas made from tabs are the only field
                 ' separators that Input reads later.
-                prSS(prAA) = prSS(prAA).Replace(",", "，").Replace(Chr(9), ",").Replace(" ", "").Replace(Chr(34), "").Replace(Chr(33088), "")
+                prSS(prAA) = prSS(prAA).Replace(",", "，").Replace(vbTab, ",").Replace(" ", "").Replace(ControlChars.Quote, "").Replace(Chr(33088), "")
             Loop
         Finally
             FileClose(1)
